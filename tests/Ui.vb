@@ -5,9 +5,9 @@
 ''' </summary>
 Module Ui
 
-    ''' <summary>Pumps the message loop until done() holds or ten seconds pass.</summary>
-    Function WaitFor(done As Func(Of Boolean)) As Boolean
-        Dim giveUp = Date.Now.AddSeconds(10)
+    ''' <summary>Pumps the message loop until done() holds or the seconds pass.</summary>
+    Function WaitFor(done As Func(Of Boolean), Optional seconds As Integer = 10) As Boolean
+        Dim giveUp = Date.Now.AddSeconds(seconds)
         Do Until done() OrElse Date.Now > giveUp
             Application.DoEvents()
             Threading.Thread.Sleep(10)
