@@ -99,9 +99,7 @@ Public Class BrowserTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         server.Dispose()
-        For Each window In Application.OpenForms.Cast(Of Form)().ToList()
-            window.Dispose()
-        Next
+        CloseWindows()
     End Sub
 
 End Class

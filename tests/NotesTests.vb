@@ -40,9 +40,7 @@ Public Class NotesTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         IO.File.Delete(path)
-        For Each window In Application.OpenForms.Cast(Of Form)().ToList()
-            window.Dispose()
-        Next
+        CloseWindows()
     End Sub
 
 End Class

@@ -44,9 +44,7 @@ Public Class ProgramTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each window In Application.OpenForms.Cast(Of Form)().ToList()
-            window.Dispose()
-        Next
+        CloseWindows()
     End Sub
 
 End Class

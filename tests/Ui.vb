@@ -20,6 +20,13 @@ Module Ui
         Return Application.OpenForms.OfType(Of T)().FirstOrDefault()
     End Function
 
+    ''' <summary>Closes every window that a test left open.</summary>
+    Sub CloseWindows()
+        For Each window In Application.OpenForms.Cast(Of Form)().ToList()
+            window.Dispose()
+        Next
+    End Sub
+
     ''' <summary>Starts the program as Windows would and hands its main window to whenShown.</summary>
     Sub RunProgram(whenShown As Action(Of Form1))
         Dim timer As New Timer With {.Interval = 200}
@@ -61,7 +68,7 @@ Module Ui
         Return shown
     End Function
 
-    ''' <summary>Types text into the field that has the focus and presses Enter.</summary>
+    ''' <summary>Puts text into the field that has the focus and clicks the button that Enter clicks.</summary>
     Function Entering(Optional text As String = Nothing) As Action(Of Form)
         Return Sub(dialog)
                    If text IsNot Nothing Then dialog.ActiveControl.Text = text
@@ -69,7 +76,7 @@ Module Ui
                End Sub
     End Function
 
-    ''' <summary>Presses Escape.</summary>
+    ''' <summary>Clicks the button that Escape clicks.</summary>
     Function Cancelling() As Action(Of Form)
         Return Sub(dialog) CType(dialog.CancelButton, Button).PerformClick()
     End Function
