@@ -29,9 +29,9 @@ Public Class Form1
         ' This replaces whatever the user typed with the address actually loaded, including any
         ' redirect.
         ToolStripComboBox1.Text = WebBrowser1.Url.ToString
-        ' DocumentCompleted can fire more than once per visit, once for each frame, and nothing
-        ' checks for duplicates, so the same address can be listed many times.
-        ToolStripComboBox1.Items.Add(WebBrowser1.Url.ToString)
+        ' DocumentCompleted can fire more than once per visit, once for each frame, so an
+        ' address already listed is not added again.
+        If Not ToolStripComboBox1.Items.Contains(WebBrowser1.Url.ToString) Then ToolStripComboBox1.Items.Add(WebBrowser1.Url.ToString)
     End Sub
 
     Private Sub QuitSpeedBrowserToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuitSpeedBrowserToolStripMenuItem.Click

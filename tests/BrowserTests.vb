@@ -38,8 +38,10 @@ Public Class BrowserTests
     <Fact>
     Sub RefreshLoadsPageAgain()
         Visit(server.Address & "one")
+        Dim loaded = False
+        AddHandler browser.WebBrowser1.DocumentCompleted, Sub() loaded = True
         browser.ToolStripButton4.PerformClick()
-        Assert.True(WaitFor(Function() browser.ToolStripComboBox1.Items.Count = 2))
+        Assert.True(WaitFor(Function() loaded))
         Assert.Equal({"/one", "/one"}, server.Requests)
     End Sub
 
